@@ -749,6 +749,8 @@ Public Class Form1
             Me.Text = "Korsan TV 2.3 - " & ListBox1.Text
         End If
         If ListBox1.Text = "Kanal 54" Then
+            flash.Movie = False
+            flash.visible = False
             mediaplayer.URL = "http://www.bizidinle.com/player/SAlone.asp?id=8"
             Label3.Text = ListBox1.Text & "   " & "-   Yayın türü: Yerel"
             Me.Text = "Korsan TV 2.3 - " & ListBox1.Text
@@ -839,6 +841,8 @@ Public Class Form1
     ''' </summary>
     Private Sub ListBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.Click
         If ListBox2.Text = "Radyo Understation" Then
+            flash.Movie = False
+            flash.visible = False
             mediaplayer.URL = "http://www.understation.info:8040"
             Label3.Text = ListBox2.Text & "   " & "-   Yayın türü:Genel   Tarz: Türkçe Rap(Ceza Fan)"
             Me.Text = "Korsan TV 2.3 - " & ListBox2.Text
@@ -858,8 +862,11 @@ Public Class Form1
             flash.Playing = True
             flash.visible = True
             flash.Play()
+            Me.Text = "Korsan TV 2.3 - " & ListBox2.Text
         End If
         If ListBox2.Text = "Radyo MicBeatz" Then
+            flash.Movie = False
+            flash.visible = False
             mediaplayer.URL = "http://www.mic-beatz.com:8005"
             Label3.Text = ListBox2.Text & "   " & "-   Yayın türü:Genel   Tarz:Yabancı Rap(Sagopa Fan)"
             Me.Text = "Korsan TV 2.3 - " & ListBox2.Text
