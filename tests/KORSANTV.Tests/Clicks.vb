@@ -1,19 +1,17 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Does what a mouse click does to Form1's controls: the program reads the selected row in its
 ''' Click handlers, so a row is selected first and then the control's Click is raised.
 ''' </summary>
 Module Clicks
 
-    Sub ClickRow(ByVal list As System.Windows.Forms.ListBox, ByVal row As String)
+    Sub ClickRow(ByVal list As ListBox, ByVal row As String)
         list.SelectedItem = row
         Assert.Equal(row, list.Text)
         RaiseClick(list)
     End Sub
 
-    Sub RaiseClick(ByVal control As System.Windows.Forms.Control)
-        GetType(System.Windows.Forms.Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, New Object() {EventArgs.Empty})
+    Sub RaiseClick(ByVal control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, New Object() {EventArgs.Empty})
     End Sub
 
 End Module

@@ -53,7 +53,7 @@ Public Class PlayingTests
         End Using
     End Sub
 
-    Private Shared Sub ClickEach(ByVal form As Form1, ByVal list As System.Windows.Forms.ListBox, ByVal prefix As String)
+    Private Shared Sub ClickEach(ByVal form As Form1, ByVal list As ListBox, ByVal prefix As String)
         For Each row As String In list.Items.Cast(Of String).ToList()
             ClickRow(list, row)
             Assert.Equal(prefix & row, form.Text)
