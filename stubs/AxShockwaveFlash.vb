@@ -13,12 +13,14 @@ Namespace Global.AxShockwaveFlashObjects
         Public Property OcxState As AxHost.State
         Public Property AllowFullScreen As String
 
+        ''' <summary>A new address replaces the movie that played; Playing or Play() starts it.</summary>
         Public Property Movie As String
             Get
                 Return movieValue
             End Get
             Set(ByVal value As String)
                 movieValue = value
+                playingValue = False
                 Invalidate()
             End Set
         End Property

@@ -82,6 +82,7 @@ Public Class PlayingTests
     Private Shared Sub AssertMediaPlayerAlone(ByVal form As Form1)
         Assert.False(form.flash.Visible)
         Assert.Equal("False", form.flash.Movie)
+        Assert.False(form.flash.Playing)
         Assert.Equal(PlayState.Playing, form.mediaplayer.playState)
     End Sub
 
